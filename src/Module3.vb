@@ -1,0 +1,28 @@
+Module Module3
+
+    Public Sub RefreshGameList1()
+        Form1.GameList.Items.Clear()
+        ' Every call rereads the database path from the registry, so a changed setting takes
+        ' effect on the next refresh.
+        Dim REGVRFY_CDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Fabrikam Software\Project Unification", "Cheat_Database", Nothing)
+        Dim strConnString As String
+        Dim DBConn As New System.Data.OleDb.OleDbConnection
+        Dim db As DataTable = Nothing
+        Dim restrictionValues(3) As String
+        ' Index 3 is the table-type restriction, so views and system tables are left out of the
+        ' game list.
+        restrictionValues(3) = "Table"
+        strConnString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & REGVRFY_CDB
+        DBConn.ConnectionString = strConnString
+        DBConn.Open()
+        db = DBConn.GetSchema("Tables", restrictionValues)
+        DBConn.Close()
+        Dim i As Integer
+        For i = 0 To db.Rows.Count - 1
+            ' Column 2 of the schema row is the table name.
+            Form1.GameList.Items.Add(db.Rows(i)(2).ToString)
+        Next i
+        'Choose default datagrid view
+        Form1.GameList.SelectedIndex = 0
+    End Sub
+End Module
