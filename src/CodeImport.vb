@@ -13,7 +13,7 @@ Public Class CodeImport
         Dim RegistryReadCheatDBValue As String
         ' The database path is read fresh from the per-user registry value "Cheat_Database" each
         ' time the form loads.
-        RegistryReadCheatDBValue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\ZenveVan LLC\Project Unification", "Cheat_Database", Nothing)
+        RegistryReadCheatDBValue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
         'Empty List so it to avoid a massive duplicate list if user canncels the file dialog
         ComboImportGameList.Items.Clear()
         'Create Database connection
@@ -64,7 +64,7 @@ Public Class CodeImport
 
     Private Sub BtnBeginImport_Click(sender As Object, e As EventArgs) Handles BtnBeginImport.Click
         'Read Registry Key for Cheat Database file location
-        RegistryReadCheatDBValue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\ZenveVan LLC\Project Unification", "Cheat_Database", Nothing)
+        RegistryReadCheatDBValue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
         'Establish a new OLE Database connection
         Dim objcommand As System.Data.OleDb.OleDbConnection = New System.Data.OleDb.OleDbConnection
         Dim objSQLCMD As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source =" & RegistryReadCheatDBValue

@@ -7,7 +7,7 @@ Public Class Contribute
         'Read Registry Key for Install Directory to locate the contribution document and ensure that it exists
         Dim RegistryReadInstallDir As String
         ' The file name is appended directly, so InstallPath must end with a backslash.
-        RegistryReadInstallDir = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\ZenveVan LLC\Project Unification", "InstallPath", Nothing)
+        RegistryReadInstallDir = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "InstallPath", Nothing)
         'Read the actual contribution document
         If My.Computer.FileSystem.FileExists(RegistryReadInstallDir & "Contribute.rtf") Then
             RichTextBox1.LoadFile(RegistryReadInstallDir & "Contribute.rtf", RichTextBoxStreamType.RichText)

@@ -3,7 +3,7 @@ Public Class FAQ
         'Read Registry Key for Install Directory to locate the FAQ and ensure that it exists
         Dim RegistryReadInstallDir As String
         ' The file name is appended directly, so InstallPath must end with a backslash.
-        RegistryReadInstallDir = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\ZenveVan LLC\Project Unification", "InstallPath", Nothing)
+        RegistryReadInstallDir = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "InstallPath", Nothing)
         'Read the actual FAQ
         If My.Computer.FileSystem.FileExists(RegistryReadInstallDir & "FAQ.rtf") Then
             RichTextBox1.LoadFile(RegistryReadInstallDir & "FAQ.rtf", RichTextBoxStreamType.RichText)

@@ -6,7 +6,7 @@ Public Class ModCode
         If TXTBoxUpdateCode.Text = "" Or TXTBoxUpdateEffect.Text = "" Then
             MessageBox.Show("You must provide both a code (PNACH) and provide the code/cheat effect.", "Unable To Edit Code", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            Dim regValueDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Northwind Softworks\Project Unification", "Cheat_Database", Nothing)
+            Dim regValueDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
             Dim CurrentMDBVer As OleDbConnection
             Dim ds As New DataSet
             Dim da As OleDbDataAdapter
@@ -49,7 +49,7 @@ Public Class ModCode
     ''' This uses the same ID lookup as the save, so both act on the same row.
     ''' </summary>
     Private Sub ModCode_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim regValueDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Northwind Softworks\Project Unification", "Cheat_Database", Nothing)
+        Dim regValueDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
         Dim CurrentMDBVer As OleDbConnection
         Dim ds As New DataSet
         Dim da As OleDbDataAdapter

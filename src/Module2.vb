@@ -1,7 +1,7 @@
 Module Module2
 
     Public Sub RefreshCodeList()
-        Dim REGVRFY_CDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Fabrikam Software\Project Unification", "Cheat_Database", Nothing)
+        Dim REGVRFY_CDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
         Dim strConnString As String
         Dim DBConn As New System.Data.OleDb.OleDbConnection
         Dim DBData As New System.Data.DataSet

@@ -4,7 +4,7 @@ Module Module3
         Form1.GameList.Items.Clear()
         ' Every call rereads the database path from the registry, so a changed setting takes
         ' effect on the next refresh.
-        Dim REGVRFY_CDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Fabrikam Software\Project Unification", "Cheat_Database", Nothing)
+        Dim REGVRFY_CDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
         Dim strConnString As String
         Dim DBConn As New System.Data.OleDb.OleDbConnection
         Dim db As DataTable = Nothing

@@ -1,7 +1,7 @@
 Public Class Readme
 
     Private Sub Readme_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim REGVRFY_INSTDIR As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Fabrikam Software\Project Unification", "InstallPath", Nothing)
+        Dim REGVRFY_INSTDIR As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "InstallPath", Nothing)
         ' The install path is joined with no separator, so the registry value must end with a
         ' backslash. If neither file exists, the box stays empty.
         If My.Computer.FileSystem.FileExists(REGVRFY_INSTDIR + "Readme.rtf") Then

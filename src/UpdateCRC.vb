@@ -2,7 +2,7 @@ Module UpdateCRC
 
     Public Sub UpdateCRC1()
         'Get the directory of the CHEAT_DATABASE
-        Dim REGVRFY_CDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Fabrikam Software\Project Unification", "Cheat_Database", Nothing)
+        Dim REGVRFY_CDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
         'Setup variables
         Dim strConnString As String
         Dim DBConn As New System.Data.OleDb.OleDbConnection
