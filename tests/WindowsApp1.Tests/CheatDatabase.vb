@@ -6,7 +6,8 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 Friend Module CheatDatabase
 
-    Friend Const SettingsKey As String = "HKEY_CURRENT_USER\Software\Example Software Company\Project Unification"
+    Private Const SettingsPath As String = "Software\Example Software Company\Project Unification"
+    Friend Const SettingsKey As String = "HKEY_CURRENT_USER\" & SettingsPath
     Friend Folder As String
 
     ''' <summary>
@@ -26,6 +27,10 @@ Friend Module CheatDatabase
         Microsoft.Win32.Registry.SetValue(SettingsKey, "Cheat_Directory", Folder & "Cheats")
         ' The documents are copied beside the program.
         Microsoft.Win32.Registry.SetValue(SettingsKey, "InstallPath", AppDomain.CurrentDomain.BaseDirectory)
+    End Sub
+
+    Friend Sub Forget(setting As String)
+        Microsoft.Win32.Registry.CurrentUser.OpenSubKey(SettingsPath, True).DeleteValue(setting)
     End Sub
 
     ''' <summary>

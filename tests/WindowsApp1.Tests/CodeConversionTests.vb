@@ -41,7 +41,7 @@ Public Class CodeConversionTests
         Try
             Ui.Run(Sub() Assert.False(Opened().BtnConvertOnly.Visible))
         Finally
-            Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Example Software Company\Project Unification", True).DeleteValue("ProMode")
+            CheatDatabase.Forget("ProMode")
         End Try
     End Sub
 

@@ -138,7 +138,7 @@ Public Class MainWindowTests
                 Assert.Contains("What does ProMode show?", Global.WindowsApp1.My.MyProject.Forms.FAQ.RichTextBox1.Text)
                 Assert.Contains("Sending codes", Global.WindowsApp1.My.MyProject.Forms.Contribute.RichTextBox1.Text)
             End Sub)
-        Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Example Software Company\Project Unification", True).DeleteValue("InstallPath")
+        CheatDatabase.Forget("InstallPath")
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         Ui.Run(
             Sub()
