@@ -149,6 +149,27 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub DonateHandsTheDonationPageToTheDesktopsOpener()
+        CheatDatabase.Install()
+        Dim Handed As String = CheatDatabase.Folder & "handed.txt"
+        ' xdg-open runs the browser that BROWSER names with the address.
+        IO.File.WriteAllText(CheatDatabase.Folder & "browser.sh", "echo ""$1"" > " & Handed & vbLf)
+        Environment.SetEnvironmentVariable("BROWSER", "sh " & CheatDatabase.Folder & "browser.sh")
+        Ui.Run(
+            Sub()
+                MainWindow.Show()
+                MainWindow.BtnContribute.PerformClick()
+                Global.WindowsApp1.My.MyProject.Forms.Contribute.Button1.PerformClick()
+            End Sub)
+        ' The opener is not waited for.
+        For Tries = 1 To 50
+            If IO.File.Exists(Handed) AndAlso IO.File.ReadAllText(Handed) <> "" Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal("HTTP://paypal.me/ExampleDonation" & vbLf, IO.File.ReadAllText(Handed))
+    End Sub
+
+    <Fact>
     Public Sub TheRefreshEntryPointsFillTheListsAsTheStartAndThePickDo()
         CheatDatabase.Install()
         Ui.Run(
