@@ -144,4 +144,25 @@ Public Class CodeConversionTests
                 Assert.Equal("", Import.TextBox2.Text)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TheDisabledCodeImportListsTheGamesShowsAFileAndWritesTheCrcOntoTheFirstRow()
+        CheatDatabase.Install()
+        IO.File.WriteAllText(CheatDatabase.Folder & "DDDD4444.pnach", Pnach)
+        Ui.Run(
+            Sub()
+                Dim Import As New CodeImport
+                Import.Show()
+                Assert.Equal({"Alpha Racer", "Beta Quest"}, Import.ComboImportGameList.Items.Cast(Of String))
+                Import.BtnSelectPNACH.PerformClick()
+                Assert.Equal(Pnach, Import.TxtBoxPnach.Text)
+                Import.TXTGameName.Text = "Beta Quest"
+                Import.TXTGameCRC.Text = "EEEE5555"
+                Import.BtnBeginImport.PerformClick()
+            End Sub,
+            Sub(Dialog) Ui.ChooseFile(Dialog, CheatDatabase.Folder & "DDDD4444.pnach"))
+        Assert.Empty(Ui.MessageBoxes)
+        Assert.Equal({"1|EEEE5555", "2|", "5|"}, CheatDatabase.Query("SELECT ID, [Game CRC Value] FROM [Beta Quest] ORDER BY ID"))
+        Assert.Equal({"1|AAAA1111", "2|", "3|"}, CheatDatabase.Query("SELECT ID, [Game CRC Value] FROM [Alpha Racer] ORDER BY ID"))
+    End Sub
 End Class
