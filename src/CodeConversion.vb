@@ -214,8 +214,8 @@ Public Class CodeConversion
             ComboImportGameList.Items.Add(CheatTables.Rows(row).Item(2).ToString)
         Next row
 
-        'default the DB choices to the first item in the game listing box:
-        ComboImportGameList.SelectedIndex = 0
+        'default the DB choices to the first item in the game listing box, when there is one:
+        If ComboImportGameList.Items.Count > 0 Then ComboImportGameList.SelectedIndex = 0
     End Sub
 
     Private Sub BtnSavAccsImport_Click(sender As Object, e As EventArgs) Handles BtnSavAccsImport.Click
@@ -395,13 +395,12 @@ Public Class CodeConversion
         Dim FullGameCode() As String
         Dim CodeDBConnection As String
         Try
-            ' Import stops at the first empty line or at a line that is only ";", which is what a
-            ' bare "//" line converts to. Two blank lines in a row in the PNACH text, or a blank
-            ' first line, leave an empty line and end the import there while still reporting
-            ' success.
+            ' Empty lines, which two blank lines in a row in the PNACH text or a blank first line
+            ' leave, are skipped. Import stops at a line that is only ";", which is what a bare
+            ' "//" line converts to.
             For Each code In CodeLines
                 If code = "" Then
-                    Exit For
+                    Continue For
                 End If
                 code = code.Trim()
                 If code = ";" Then
@@ -478,8 +477,9 @@ Public Class CodeConversion
             'close the database connection:
             Dim CRCIDVal As Integer
             ' Column 0 is ID and rows are ordered by it, so the CRC goes only on the first
-            ' inserted row of the new table. This needs at least one row to exist.
-            CRCIDVal = CRCCheatDataSet.Tables(TXTGameName.Text).Rows(0).Item(0)
+            ' inserted row of the new table. With no rows the ID stays 0, which no row has, so
+            ' nothing is updated.
+            If CRCCheatDataSet.Tables(TXTGameName.Text).Rows.Count > 0 Then CRCIDVal = CRCCheatDataSet.Tables(TXTGameName.Text).Rows(0).Item(0)
             Dim CRCDBUpdate As String
             ' The ID is an Integer read from the table, while the CRC text itself is passed as a
             ' parameter.

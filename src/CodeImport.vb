@@ -31,8 +31,8 @@ Public Class CodeImport
             ' Column 2 of a Tables schema row is the table name, and each game has its own table.
             ComboImportGameList.Items.Add(dt.Rows(i).Item(2).ToString)
         Next
-        ' With no tables in the database, index 0 is out of range and this line throws.
-        ComboImportGameList.SelectedIndex = 0
+        ' With no tables in the database, the list stays empty and nothing is selected.
+        If ComboImportGameList.Items.Count > 0 Then ComboImportGameList.SelectedIndex = 0
     End Sub
 
     Private Sub BtnSelectPNACH_Click(sender As Object, e As EventArgs) Handles BtnSelectPNACH.Click
@@ -87,7 +87,7 @@ Public Class CodeImport
             objcommand.Close()
         Catch ex As Exception
             MessageBox.Show("Something went wrong!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            MsgBox(ex)
+            MsgBox(ex.ToString())
         End Try
     End Sub
 End Class

@@ -22,7 +22,7 @@ Module Module3
             ' Column 2 of the schema row is the table name.
             Form1.GameList.Items.Add(db.Rows(i)(2).ToString)
         Next i
-        'Choose default datagrid view
-        Form1.GameList.SelectedIndex = 0
+        'Choose default datagrid view, when the database holds a game:
+        If Form1.GameList.Items.Count > 0 Then Form1.GameList.SelectedIndex = 0
     End Sub
 End Module

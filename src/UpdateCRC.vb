@@ -17,9 +17,13 @@ Module UpdateCRC
         Dim SQLStmtShowDatabase As String = "SELECT * FROM [" & Form1.GameList.SelectedItem & "] ORDER BY ID"
         Dim DBDataShowDatabaseSelectedTable As New System.Data.OleDb.OleDbDataAdapter(SQLStmtShowDatabase, DBConn)
         DBDataShowDatabaseSelectedTable.Fill(DBData, Form1.GameList.SelectedItem)
-        'Do get the wonderful value
-        Dim CurrentlySelectedID As Integer = CInt(DBData.Tables(Form1.GameList.SelectedItem).Rows(0).Item(0))
-        ' Only the row with that lowest ID is read for the game checksum.
+        'Do get the wonderful value; a game with no rows leaves the ID at 0, which no row has
+        Dim CurrentlySelectedID As Integer
+        If DBData.Tables(Form1.GameList.SelectedItem).Rows.Count > 0 Then CurrentlySelectedID = CInt(DBData.Tables(Form1.GameList.SelectedItem).Rows(0).Item(0))
+        ' Only the row with that lowest ID is read for the game checksum. With no row read, the
+        ' checksum is empty rather than the previously selected game's.
+        Form1.TXTBoxCRCOverride.Text = "Selected Game CRC Value:  "
+        Form1.CurrentlySelectedGameCRCValue = ""
         Dim SQLSelectCommand1 As String = "SELECT [Game CRC Value] FROM [" & Form1.GameList.SelectedItem & "]" & " WHERE ID=" & CurrentlySelectedID
         Dim DBSelectCommand1 As System.Data.OleDb.OleDbCommand = New System.Data.OleDb.OleDbCommand(SQLSelectCommand1, DBConn)
         Dim DbSelectRead1 As System.Data.OleDb.OleDbDataReader = DBSelectCommand1.ExecuteReader

@@ -19,6 +19,11 @@ Friend Module CheatDatabase
         "CREATE TABLE [Beta Quest] (ID INTEGER PRIMARY KEY, Effect varchar, Code longtext, [Game CRC Value] varchar, Comment varchar);" &
         "INSERT INTO [Beta Quest] VALUES (1, 'Health', 'h1~h2', 'BBBB2222', 'both players'), (2, 'Money', 'm1', NULL, NULL), (5, 'Levels', 'l1~l2~l3', NULL, NULL);"
 
+    ''' <summary>
+    ''' Makes a database file that holds no game yet.
+    ''' </summary>
+    Friend Const NoGames As String = "VACUUM"
+
     Friend Sub Install(Optional sql As String = TwoGames)
         Folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName()) & IO.Path.DirectorySeparatorChar
         IO.Directory.CreateDirectory(Folder & "Cheats")

@@ -82,6 +82,22 @@ Public Class CodeConversionTests
             End Sub)
         Assert.Equal({"New Game Entry Created!", "Success!"}, Ui.MessageBoxes)
         Assert.Equal({"1|Speed|patch=1,EE,s1~patch=1,EE,s2|CCCC3333|", "2|Jump|patch=1,EE,j1||"}, CheatDatabase.Query("SELECT * FROM [Gamma Land] ORDER BY ID"))
+        ' The first game of an empty database, with no cheats to insert, makes an empty table.
+        CheatDatabase.Install(CheatDatabase.NoGames)
+        Ui.Run(
+            Sub()
+                Dim Import = Opened()
+                Assert.True(Import.Visible)
+                Assert.Empty(Import.ComboImportGameList.Items)
+                Import.TextBox1.Text = "gametitle=Delta Zone"
+                Import.RadioNewGameCodes.Checked = True
+                Import.TXTGameName.Text = "Delta Zone"
+                Import.TXTGameCRC.Text = "DDDD4444"
+                Import.BtnBeginImport.PerformClick()
+                Assert.Equal({"Delta Zone"}, Import.ComboImportGameList.Items.Cast(Of String))
+            End Sub)
+        Assert.Equal({"New Game Entry Created!", "Success!"}, Ui.MessageBoxes)
+        Assert.Empty(CheatDatabase.Query("SELECT * FROM [Delta Zone]"))
     End Sub
 
     <Fact>
@@ -94,9 +110,14 @@ Public Class CodeConversionTests
                 Import.RadioMergeCodes.Checked = True
                 Import.ComboImportGameList.SelectedIndex = 1
                 Import.BtnBeginImport.PerformClick()
+                ' Two blank lines in a row end no import.
+                Import.TextBox1.Text = Pnach.Replace("s2", "s2" & Environment.NewLine)
+                Import.ComboImportGameList.SelectedIndex = 0
+                Import.BtnBeginImport.PerformClick()
             End Sub)
-        Assert.Equal({"Success!"}, Ui.MessageBoxes)
+        Assert.Equal({"Success!", "Success!"}, Ui.MessageBoxes)
         Assert.Equal({"6|Speed|patch=1,EE,s1~patch=1,EE,s2|", "7|Jump|patch=1,EE,j1|"}, CheatDatabase.Query("SELECT ID, Effect, Code, [Game CRC Value] FROM [Beta Quest] WHERE ID > 5"))
+        Assert.Equal({"4|Speed", "5|Jump"}, CheatDatabase.Query("SELECT ID, Effect FROM [Alpha Racer] WHERE ID > 3"))
     End Sub
 
     <Fact>
@@ -159,9 +180,13 @@ Public Class CodeConversionTests
                 Import.TXTGameName.Text = "Beta Quest"
                 Import.TXTGameCRC.Text = "EEEE5555"
                 Import.BtnBeginImport.PerformClick()
+                Assert.Empty(Ui.MessageBoxes)
+                ' A game with no table is reported, with the error itself in a second box.
+                Import.TXTGameName.Text = "Gamma Land"
+                Import.BtnBeginImport.PerformClick()
             End Sub,
             Sub(Dialog) Ui.ChooseFile(Dialog, CheatDatabase.Folder & "DDDD4444.pnach"))
-        Assert.Empty(Ui.MessageBoxes)
+        Assert.Equal({"Error", "WindowsApp1"}, Ui.MessageBoxes)
         Assert.Equal({"1|EEEE5555", "2|", "5|"}, CheatDatabase.Query("SELECT ID, [Game CRC Value] FROM [Beta Quest] ORDER BY ID"))
         Assert.Equal({"1|AAAA1111", "2|", "3|"}, CheatDatabase.Query("SELECT ID, [Game CRC Value] FROM [Alpha Racer] ORDER BY ID"))
     End Sub

@@ -23,11 +23,19 @@ Public Class MainWindowTests
                 Assert.Equal({"Alpha Racer", "Beta Quest"}, Items(MainWindow.GameList))
                 Assert.Equal(0, MainWindow.GameList.SelectedIndex)
             End Sub)
+        ' A database with no game yet starts with empty lists.
+        CheatDatabase.Install(CheatDatabase.NoGames)
+        Ui.Run(
+            Sub()
+                MainWindow.Show()
+                Assert.True(MainWindow.Visible)
+                Assert.Empty(MainWindow.GameList.Items)
+            End Sub)
     End Sub
 
     <Fact>
     Public Sub PickingAGameListsItsEffectsInIdOrderAndShowsItsCrc()
-        CheatDatabase.Install()
+        CheatDatabase.Install(CheatDatabase.TwoGames & "CREATE TABLE [Empty Game] (ID INTEGER PRIMARY KEY, Effect varchar, Code longtext, [Game CRC Value] varchar, Comment varchar);")
         Ui.Run(
             Sub()
                 MainWindow.Show()
@@ -36,6 +44,11 @@ Public Class MainWindowTests
                 Assert.Equal({"Health", "Money", "Levels"}, Items(MainWindow.CheckedListBox1))
                 Assert.Equal("Selected Game CRC Value:  BBBB2222", MainWindow.TXTBoxCRCOverride.Text)
                 Assert.Equal("BBBB2222", MainWindow.CurrentlySelectedGameCRCValue)
+                ' A game with no cheats has no CRC, and keeps none of the game picked before.
+                MainWindow.GameList.SelectedIndex = 2
+                Assert.Empty(MainWindow.CheckedListBox1.Items)
+                Assert.Equal("Selected Game CRC Value:  ", MainWindow.TXTBoxCRCOverride.Text)
+                Assert.Equal("", MainWindow.CurrentlySelectedGameCRCValue)
             End Sub)
     End Sub
 
