@@ -36,19 +36,20 @@ Public Class CodeConversion
             iStreamReader = New IO.StreamReader(ofdOpenPNACH.FileName, True)
             'replace the textbox text for the cheat file with the newly opened text:
             TextBox1.Text = iStreamReader.ReadToEnd()
-        End If
+            iStreamReader.Close()
 
-        'Automatically get CRC value from document name and also the game name from gametitle field:
-        TXTGameCRC.Text = Path.GetFileNameWithoutExtension(ofdOpenPNACH.FileName)
-        For Each line In TextBox1.Lines
-            ' If several lines contain "gametitle=", the last one wins.
-            If line.Contains("gametitle=") Then
-                TXTGameName.Text = line
-                ' Drops the first 10 characters, the length of "gametitle=". The name is only
-                ' right when the key starts the line: "gametitle=Some Game" gives "Some Game".
-                TXTGameName.Text = TXTGameName.Text.Remove(0, 10)
-            End If
-        Next
+            'Automatically get CRC value from document name and also the game name from gametitle field:
+            TXTGameCRC.Text = Path.GetFileNameWithoutExtension(ofdOpenPNACH.FileName)
+            For Each line In TextBox1.Lines
+                ' If several lines contain "gametitle=", the last one wins.
+                If line.Contains("gametitle=") Then
+                    TXTGameName.Text = line
+                    ' Drops the first 10 characters, the length of "gametitle=". The name is only
+                    ' right when the key starts the line: "gametitle=Some Game" gives "Some Game".
+                    TXTGameName.Text = TXTGameName.Text.Remove(0, 10)
+                End If
+            Next
+        End If
 
     End Sub
 
@@ -386,6 +387,7 @@ Public Class CodeConversion
 
             Catch Ex As Exception
                 MessageBox.Show("Something went wrong!  It is possible that this same game name may already exist in the database, or you are using characters in the name that are not allowed.", "Code Import Process Failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                codeDatabaseConnect.Close()
                 Exit Sub
             End Try
         End If
@@ -443,8 +445,11 @@ Public Class CodeConversion
                     TableCreateCommand.Parameters.Add(New OleDbParameter("Effect", DayofCheat))
                     TableCreateCommand.Parameters.Add(New OleDbParameter("Code", Cheats))
                     codeDatabaseConnect.Open()
-                    TableCreateCommand.ExecuteNonQuery()
-                    codeDatabaseConnect.Close()
+                    Try
+                        TableCreateCommand.ExecuteNonQuery()
+                    Finally
+                        codeDatabaseConnect.Close()
+                    End Try
                 End If
             Next
             ' Reached only if every row was inserted.

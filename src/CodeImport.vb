@@ -59,6 +59,7 @@ Public Class CodeImport
             Dim PNACHStream As New StreamReader(OFD.FileName, True)
             ' The reader detects a byte-order mark, and the whole file is shown at once.
             Me.TxtBoxPnach.Text = PNACHStream.ReadToEnd
+            PNACHStream.Close()
         End If
     End Sub
 
@@ -84,10 +85,11 @@ Public Class CodeImport
         objcommand.Open()
         Try
             cmdWrite.ExecuteNonQuery()
-            objcommand.Close()
         Catch ex As Exception
             MessageBox.Show("Something went wrong!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             MsgBox(ex.ToString())
+        Finally
+            objcommand.Close()
         End Try
     End Sub
 End Class

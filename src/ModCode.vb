@@ -76,14 +76,17 @@ Public Class ModCode
         While Reader.Read
             TXTBoxCurEffect.Text = Reader.Item("Effect").ToString()
         End While
+        Reader.Close()
         Reader = CommandCurCom.ExecuteReader
         While Reader.Read
             TXTBoxCurCom.Text = Reader.Item("Comment").ToString()
         End While
+        Reader.Close()
         Reader = CommandCurCode.ExecuteReader
         While Reader.Read
             TXTBoxCurCode.Text = Reader.Item("Code").ToString()
         End While
+        Reader.Close()
         CurrentMDBVer.Close()
     End Sub
     Private Sub ModCode_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

@@ -100,6 +100,10 @@ Namespace Global.System.Data.OleDb
             Return Engine.Read()
         End Function
 
+        Sub Close()
+            Engine.Close()
+        End Sub
+
         Default ReadOnly Property Item(name As String) As Object
             Get
                 Return Engine(name)
