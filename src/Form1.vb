@@ -49,6 +49,8 @@ Public Class Form1
     ''' CodeConversion reads back.
     ''' </summary>
     Private Sub BtnCreateProfile_Click(sender As Object, e As EventArgs) Handles BtnCreateProfile.Click
+        'A database with no game yet has nothing to write:
+        If GameList.SelectedIndex < 0 Then Exit Sub
         Dim REGVRFY_CDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
         Dim REGVRFY_CDIR As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Directory", Nothing)
         Dim DBConn As New System.Data.OleDb.OleDbConnection

@@ -66,6 +66,15 @@ Public Class MainWindowTests
         Assert.Equal({"Cheat Profile Created"}, Ui.MessageBoxes)
         Dim Expected As String = String.Join(Environment.NewLine, "gametitle=Beta Quest", "", "//Health", "h1", "h2", "", "//Levels", "l1", "l2", "l3", "", "")
         Assert.Equal(Expected, IO.File.ReadAllText(CheatDatabase.Folder & "Cheats/BBBB2222.pnach"))
+        ' A database with no game yet writes no profile.
+        CheatDatabase.Install(CheatDatabase.NoGames)
+        Ui.Run(
+            Sub()
+                MainWindow.Show()
+                MainWindow.BtnCreateProfile.PerformClick()
+            End Sub)
+        Assert.Empty(Ui.MessageBoxes)
+        Assert.Empty(IO.Directory.GetFiles(CheatDatabase.Folder & "Cheats"))
     End Sub
 
     <Fact>
