@@ -7,18 +7,18 @@ Public Class ModCode
             MessageBox.Show("You must provide both a code (PNACH) and provide the code/cheat effect.", "Unable To Edit Code", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             Dim regValueDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
-            Dim CurrentMDBVer As OleDbConnection
+            Dim CurrentMDBConn As OleDbConnection
             Dim ds As New DataSet
             Dim da As OleDbDataAdapter
             Dim classcheatvalID As Integer
             Dim con As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & regValueDB
-            CurrentMDBVer = New OleDbConnection()
-            CurrentMDBVer.ConnectionString = con
-            CurrentMDBVer.Open()
+            CurrentMDBConn = New OleDbConnection()
+            CurrentMDBConn.ConnectionString = con
+            CurrentMDBConn.Open()
             ' The table name is the game selected in Form1's list. Rows are ordered by ID so the
             ' selected cheat index can be used as a row position.
             Dim DatabaseReadString As String = "SELECT * FROM [" & Form1.GameList.SelectedItem & "] ORDER BY ID"
-            da = New OleDbDataAdapter(DatabaseReadString, CurrentMDBVer)
+            da = New OleDbDataAdapter(DatabaseReadString, CurrentMDBConn)
             da.Fill(ds, Form1.GameList.SelectedItem)
             ' Column 0 is read as the ID. For example, index 2 takes the row with the third-lowest
             ' ID. An index past the last row throws.
@@ -26,19 +26,19 @@ Public Class ModCode
             Dim Databaseeffectupdate As String = "UPDATE [" & Form1.GameList.SelectedItem & "] SET [Effect]=? WHERE ID=" & classcheatvalID
             Dim Databasecodeupdate As String = "UPDATE [" & Form1.GameList.SelectedItem & "] SET [Code]=? WHERE ID=" & classcheatvalID
             Dim Databasecommentupdate As String = "UPDATE [" & Form1.GameList.SelectedItem & "] SET [Comment]=? WHERE ID=" & classcheatvalID
-            Dim CommandDatabaseEffect As OleDbCommand = New OleDbCommand(Databaseeffectupdate, CurrentMDBVer)
+            Dim CommandDatabaseEffect As OleDbCommand = New OleDbCommand(Databaseeffectupdate, CurrentMDBConn)
             ' OLE DB matches parameters to "?" by position, not by name.
             CommandDatabaseEffect.Parameters.AddWithValue("@Effect", TXTBoxUpdateEffect.Text)
-            Dim CommandDatabaseCode As OleDbCommand = New OleDbCommand(Databasecodeupdate, CurrentMDBVer)
+            Dim CommandDatabaseCode As OleDbCommand = New OleDbCommand(Databasecodeupdate, CurrentMDBConn)
             CommandDatabaseCode.Parameters.AddWithValue("@Code", TXTBoxUpdateCode.Text)
-            Dim CommandDatabaseComment As OleDbCommand = New OleDbCommand(Databasecommentupdate, CurrentMDBVer)
+            Dim CommandDatabaseComment As OleDbCommand = New OleDbCommand(Databasecommentupdate, CurrentMDBConn)
             CommandDatabaseComment.Parameters.AddWithValue("@Comment", TXTBoxUpdateComment.Text)
             ' Each update runs on its own, so if a later one throws, the earlier ones stay
             ' written.
             CommandDatabaseEffect.ExecuteNonQuery()
             CommandDatabaseCode.ExecuteNonQuery()
             CommandDatabaseComment.ExecuteNonQuery()
-            CurrentMDBVer.Close()
+            CurrentMDBConn.Close()
             MessageBox.Show("The code has been edited successfully!", "Code Update Successful", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Me.Close()
         End If
@@ -50,25 +50,24 @@ Public Class ModCode
     ''' </summary>
     Private Sub ModCode_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim regValueDB As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
-        Dim CurrentMDBVer As OleDbConnection
+        Dim CurrentMDBConn As OleDbConnection
         Dim ds As New DataSet
         Dim da As OleDbDataAdapter
         Dim classcheatvalID As Integer
         Dim con As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & regValueDB
-        CurrentMDBVer = New OleDbConnection()
-        CurrentMDBVer.ConnectionString = con
-        CurrentMDBVer.Open()
+        CurrentMDBConn = New OleDbConnection()
+        CurrentMDBConn.ConnectionString = con
+        CurrentMDBConn.Open()
         Dim DatabaseReadString As String = "SELECT * FROM [" & Form1.GameList.SelectedItem & "] ORDER BY ID"
-        da = New OleDbDataAdapter(DatabaseReadString, CurrentMDBVer)
+        da = New OleDbDataAdapter(DatabaseReadString, CurrentMDBConn)
         da.Fill(ds, Form1.GameList.SelectedItem)
         classcheatvalID = ds.Tables(Form1.GameList.SelectedItem).Rows(Form1.selectedcheatindexval).Item(0)
         Dim DatabaseReadCheatEffectString As String = "SELECT [Effect] FROM [" & Form1.GameList.SelectedItem & "]" & " WHERE ID=" & classcheatvalID
-        ' This selects the Comment column and feeds TXTBoxCurCom. The next query selects Code.
-        Dim DatabaseReadCheatCodeString As String = "SELECT [Comment] FROM [" & Form1.GameList.SelectedItem & "]" & " WHERE ID=" & classcheatvalID
-        Dim DatabaseReadCheatComString As String = "SELECT [Code] FROM [" & Form1.GameList.SelectedItem & "]" & " WHERE ID=" & classcheatvalID
-        Dim CommandCurEffect As OleDbCommand = New OleDbCommand(DatabaseReadCheatEffectString, CurrentMDBVer)
-        Dim CommandCurCom As OleDbCommand = New OleDbCommand(DatabaseReadCheatCodeString, CurrentMDBVer)
-        Dim CommandCurCode As OleDbCommand = New OleDbCommand(DatabaseReadCheatComString, CurrentMDBVer)
+        Dim DatabaseReadCheatComString As String = "SELECT [Comment] FROM [" & Form1.GameList.SelectedItem & "]" & " WHERE ID=" & classcheatvalID
+        Dim DatabaseReadCheatCodeString As String = "SELECT [Code] FROM [" & Form1.GameList.SelectedItem & "]" & " WHERE ID=" & classcheatvalID
+        Dim CommandCurEffect As OleDbCommand = New OleDbCommand(DatabaseReadCheatEffectString, CurrentMDBConn)
+        Dim CommandCurCom As OleDbCommand = New OleDbCommand(DatabaseReadCheatComString, CurrentMDBConn)
+        Dim CommandCurCode As OleDbCommand = New OleDbCommand(DatabaseReadCheatCodeString, CurrentMDBConn)
         Dim Reader As OleDbDataReader
         Reader = CommandCurEffect.ExecuteReader
         ' If more than one row matched, the last one would win. If none matched, the box keeps its
@@ -87,7 +86,7 @@ Public Class ModCode
             TXTBoxCurCode.Text = Reader.Item("Code").ToString()
         End While
         Reader.Close()
-        CurrentMDBVer.Close()
+        CurrentMDBConn.Close()
     End Sub
     Private Sub ModCode_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' This runs on every close, whether or not anything was saved.
