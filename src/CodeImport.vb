@@ -17,16 +17,16 @@ Public Class CodeImport
         'Empty List so it to avoid a massive duplicate list if user canncels the file dialog
         ComboImportGameList.Items.Clear()
         'Create Database connection
-        Dim objcommand As System.Data.OleDb.OleDbConnection = New System.Data.OleDb.OleDbConnection
+        Dim objconnection As System.Data.OleDb.OleDbConnection = New System.Data.OleDb.OleDbConnection
         Dim dt As DataTable = Nothing
 
-        objcommand.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & RegistryReadCheatDBValue
+        objconnection.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & RegistryReadCheatDBValue
         ' The fourth schema restriction is the table type, so "Table" keeps system tables and
         ' views out of the game list.
         Dim restrict() As String = New String() {Nothing, Nothing, Nothing, "Table"}
-        objcommand.Open()
-        dt = objcommand.GetSchema("Tables", restrict)
-        objcommand.Close()
+        objconnection.Open()
+        dt = objconnection.GetSchema("Tables", restrict)
+        objconnection.Close()
         For i = 0 To dt.Rows.Count - 1
             ' Column 2 of a Tables schema row is the table name, and each game has its own table.
             ComboImportGameList.Items.Add(dt.Rows(i).Item(2).ToString)
@@ -67,29 +67,27 @@ Public Class CodeImport
         'Read Registry Key for Cheat Database file location
         RegistryReadCheatDBValue = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "Cheat_Database", Nothing)
         'Establish a new OLE Database connection
-        Dim objcommand As System.Data.OleDb.OleDbConnection = New System.Data.OleDb.OleDbConnection
-        Dim objSQLCMD As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source =" & RegistryReadCheatDBValue
-        'Open created connection to SQL DB file
-        Dim sqlConnection As String = objSQLCMD
-        objcommand.ConnectionString = sqlConnection
+        Dim objconnection As System.Data.OleDb.OleDbConnection = New System.Data.OleDb.OleDbConnection
+        Dim objConnectionString As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source =" & RegistryReadCheatDBValue
+        objconnection.ConnectionString = objConnectionString
 
         ' A table name cannot be a parameter, so the game name is spliced in with "]" removed to
         ' keep it one bracketed identifier. Only the row with ID 1 is updated.
         Dim RowUpdate As String = "UPDATE [" & TXTGameName.Text.Replace("]", "") & "] SET [Game CRC Value] = ? WHERE ID= 1"
 
-        Dim cmdWrite As OleDbCommand = New OleDbCommand(RowUpdate, objcommand)
+        Dim cmdWrite As OleDbCommand = New OleDbCommand(RowUpdate, objconnection)
         ' OleDb binds parameters by position to the "?" marker, not by this name.
         cmdWrite.Parameters.Add(New OleDbParameter("[Game CRC Value]", TXTGameCRC.Text))
 
         ' An open failure happens before the Try, so it skips the error message below.
-        objcommand.Open()
+        objconnection.Open()
         Try
             cmdWrite.ExecuteNonQuery()
         Catch ex As Exception
             MessageBox.Show("Something went wrong!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             MsgBox(ex.ToString())
         Finally
-            objcommand.Close()
+            objconnection.Close()
         End Try
     End Sub
 End Class
