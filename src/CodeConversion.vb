@@ -161,11 +161,11 @@ Public Class CodeConversion
 
         ' A missing ProMode value counts as 1 and shows the two convert-only buttons. Values other
         ' than 0 or 1 leave the designer setting, which hides them.
-        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "ProMode", CInt(1)) = CInt(1) Then
+        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "ProMode", 1) = 1 Then
             BtnSavAccsImport.Visible = True
             BtnConvertOnly.Visible = True
         End If
-        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "ProMode", CInt(1)) = CInt(0) Then
+        If My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\Example Software Company\Project Unification", "ProMode", 1) = 0 Then
             BtnSavAccsImport.Visible = False
             BtnConvertOnly.Visible = False
         End If
@@ -196,15 +196,15 @@ Public Class CodeConversion
         dbConnectCode.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + RegistryReadCheatDBValue
 
         'Restrict the schema to tables only:
-        Dim TableTypesAggregate(3) As String
+        Dim SchemaRestrictions(3) As String
         ' The four restrictions are catalog, schema, table name and table type. Only the type is
         ' set, so system tables and views are left out and each listed entry is one game table.
-        TableTypesAggregate(3) = "Table"
+        SchemaRestrictions(3) = "Table"
 
         'get the schema from the database (This means for xls, mdb, etc. the names of tabs, query names, table names, macro
         'names, module names, etc.):
         dbConnectCode.Open()
-        CheatTables = dbConnectCode.GetSchema("Tables", TableTypesAggregate)
+        CheatTables = dbConnectCode.GetSchema("Tables", SchemaRestrictions)
         dbConnectCode.Close()
 
         'The table names are held in the third column of the data table, so I loop through rows of the data table and add
@@ -243,8 +243,8 @@ Public Class CodeConversion
     ''' </summary>
     Private Sub BtnBeginImport_Click(sender As Object, e As EventArgs) Handles BtnBeginImport.Click
 
-        Dim Cheats As String
-        Dim DayofCheat As String
+        Dim CheatCode As String
+        Dim CheatEffect As String
         Dim CodeLines() As String
         Dim ToTheDB As String
 
@@ -366,13 +366,13 @@ Public Class CodeConversion
                 dbConnectCheat.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + RegistryReadCheatDBValue
 
                 'Restrict the schema to tables only:
-                Dim CheatTableName(3) As String
-                CheatTableName(3) = "Table"
+                Dim SchemaRestrictions(3) As String
+                SchemaRestrictions(3) = "Table"
 
                 'get the schema from the database (This means for xls, mdb, etc. the names of tabs, query names, table names, macro
                 'names, module names, etc.):
                 dbConnectCheat.Open()
-                CheatTables = dbConnectCheat.GetSchema("Tables", CheatTableName)
+                CheatTables = dbConnectCheat.GetSchema("Tables", SchemaRestrictions)
                 dbConnectCheat.Close()
 
                 'The table names are held in the third column of the data table, so I loop through rows of the data table and add
@@ -430,23 +430,23 @@ Public Class CodeConversion
                     ' second ";", is the code. A line with no ";" throws here; the outer Catch
                     ' then shows the format error, and rows already inserted remain.
                     FullGameCode = code.Split(";")
-                    DayofCheat = FullGameCode(0)
-                    Cheats = FullGameCode(1)
+                    CheatEffect = FullGameCode(0)
+                    CheatCode = FullGameCode(1)
 
                     'Now, make the addition to the database:
                     Dim codeDatabaseConnect As New OleDbConnection()
                     CodeDBConnection = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source =" & RegistryReadCheatDBValue
                     codeDatabaseConnect.ConnectionString = CodeDBConnection
-                    Scode = "INSERT INTO [" + ToTheDB.ToString() + "] (Effect, Code) values (?, ?)"
-                    Dim TableCreateCommand As New OleDbCommand(Scode, codeDatabaseConnect)
+                    Scode = "INSERT INTO [" + ToTheDB + "] (Effect, Code) values (?, ?)"
+                    Dim CodeInsertCommand As New OleDbCommand(Scode, codeDatabaseConnect)
 
                     ' OLE DB binds "?" placeholders by position, so these must be added in the
                     ' same order as the columns in the statement.
-                    TableCreateCommand.Parameters.Add(New OleDbParameter("Effect", DayofCheat))
-                    TableCreateCommand.Parameters.Add(New OleDbParameter("Code", Cheats))
+                    CodeInsertCommand.Parameters.Add(New OleDbParameter("Effect", CheatEffect))
+                    CodeInsertCommand.Parameters.Add(New OleDbParameter("Code", CheatCode))
                     codeDatabaseConnect.Open()
                     Try
-                        TableCreateCommand.ExecuteNonQuery()
+                        CodeInsertCommand.ExecuteNonQuery()
                     Finally
                         codeDatabaseConnect.Close()
                     End Try
@@ -488,7 +488,7 @@ Public Class CodeConversion
             Dim CRCDBUpdate As String
             ' The ID is an Integer read from the table, while the CRC text itself is passed as a
             ' parameter.
-            CRCDBUpdate = "UPDATE [" & TXTGameName.Text & "] SET [Game CRC Value]=? WHERE ID=" & CStr(CRCIDVal)
+            CRCDBUpdate = "UPDATE [" & TXTGameName.Text & "] SET [Game CRC Value]=? WHERE ID=" & CRCIDVal
             Dim CRCDBCommand As New OleDbCommand(CRCDBUpdate, CRCDatabaseConnect)
             CRCDBCommand.Parameters.Add(New OleDbParameter("GameCRC", TXTGameCRC.Text))
             CRCDBCommand.ExecuteNonQuery()
