@@ -18,14 +18,11 @@ Module Module2
         'Start checking stuff
         Form1.CheckedListBox1.Items.Clear()
         'Define the connection and select for the Database
-        Dim ConnectionString As String
         Dim SQLSelectCommand1 As String
         Dim DBSelectCommand1 As System.Data.OleDb.OleDbCommand
         Dim DbSelectRead1 As System.Data.OleDb.OleDbDataReader
         'Get the values in the cheat_database
-        ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & REGVRFY_CDB
         ' The same connection is reopened after being closed above.
-        DBConn.ConnectionString = ConnectionString
         DBConn.Open()
         ' Rows are read in ID order, so list positions follow ID order.
         SQLSelectCommand1 = "SELECT Effect FROM [" & Form1.GameList.SelectedItem & "] ORDER BY ID"

@@ -11,8 +11,6 @@ Module UpdateCRC
         DBConn.ConnectionString = strConnString
         'Get the dataset
         Dim DBData As New System.Data.DataSet
-        Dim strConnString1 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & REGVRFY_CDB
-        DBConn.ConnectionString = strConnString1
         DBConn.Open()
         Dim SQLStmtShowDatabase As String = "SELECT * FROM [" & Form1.GameList.SelectedItem & "] ORDER BY ID"
         Dim DBDataShowDatabaseSelectedTable As New System.Data.OleDb.OleDbDataAdapter(SQLStmtShowDatabase, DBConn)
